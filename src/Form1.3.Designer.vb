@@ -1,0 +1,61 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents chbOnTop As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents niNotify As System.Windows.Forms.NotifyIcon
+    Friend WithEvents numOpacity As ComponentFactory.Krypton.Toolkit.KryptonTrackBar
+    Friend WithEvents KryptonGroup8 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonLabel29 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonButton3 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel31 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonGroup9 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonLabel25 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel26 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonPanel2 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents KryptonLabel27 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel30 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonButton2 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel28 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStatLastStart As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblStatSumStart As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel32 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel33 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel34 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel38 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents grAkce As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonLabel37 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel36 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents grPodmínky As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonLabel41 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents btnAkceWeb As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnAkceStáhnout As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnAkceZpráva As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnAkceProgram As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnAkceHudba As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnAkceOdhlásit As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnAkceHibernace As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnAkceSpánek As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnAkceRestart As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnAkceVypnout As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents grUpřesnění As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents lblUpřesnění As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel39 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbCdSec As ComponentFactory.Krypton.Toolkit.KryptonMaskedTextBox
+    Friend WithEvents tbCdMin As ComponentFactory.Krypton.Toolkit.KryptonMaskedTextBox
+    Friend WithEvents tbCdHour As ComponentFactory.Krypton.Toolkit.KryptonMaskedTextBox
+    Friend WithEvents tbDatumČas As ComponentFactory.Krypton.Toolkit.KryptonMaskedTextBox
+    Friend WithEvents tbDatumDatum As ComponentFactory.Krypton.Toolkit.KryptonMaskedTextBox
+    Friend WithEvents tbČasČas As ComponentFactory.Krypton.Toolkit.KryptonMaskedTextBox
+    Friend WithEvents rbCountdown As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents rbDateAndTime As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents rbTime As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents tbUpřesnění2 As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonLabel43 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbUpřesnění1 As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonLabel42 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents ChSAkce As ComponentFactory.Krypton.Toolkit.KryptonCheckSet
+    Friend WithEvents KryptonGroup13 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+
+End Class
