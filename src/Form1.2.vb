@@ -260,6 +260,7 @@ Partial Public Class Form1
         LaunchItem = New JumpListLink(System.Reflection.Assembly.GetExecutingAssembly().Location, Me.Text)
         LaunchItem.Title = "Aktivovat program"
         LaunchItem.Arguments = "actme"
+        MYjumpTasks.AddJumpListItems(LaunchItem)
 
         'pridani kategorie
         MYjumplist.AddCustomCategories(MYjumpActions)
@@ -290,7 +291,7 @@ Partial Public Class Form1
         zápsiJumplistu()
     End Sub
 
-    Private Sub KryptonNumericUpDown1_ValueChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub KryptonNumericUpDown1_ValueChanged(sender As System.Object, e As System.EventArgs) Handles KryptonNumericUpDown1.ValueChanged
         panSetZměny.StateCommon.Back.Color1 = Color.FromArgb(255, 192, 255)
         btnSetSave.Visible = True
         Refresh()
@@ -365,7 +366,7 @@ Partial Public Class Form1
         Me.WindowState = FormWindowState.Normal
     End Sub
 
-    Private Sub Form1_Deactivate(sender As Object, e As System.EventArgs)
+    Private Sub Form1_Deactivate(sender As Object, e As System.EventArgs) Handles Me.Deactivate
         If Me.WindowState = FormWindowState.Minimized And ini.ReadString("General", "HideToSysTray", "False") = True Then
             niNotify.Visible = True
             Me.Hide()

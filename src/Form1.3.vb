@@ -10,11 +10,11 @@ Partial Public Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
     'DEFINICE
-    Dim ini As workIni.IniReader
+    Dim ini As New workIni.IniReader(My.Application.Info.DirectoryPath & "\Settings.ini")
     ''' <summary>
     ''' Saved plans are kept here, one section per plan name.
     ''' </summary>
-    Dim iniT As workIni.IniReader 'Ini pro plánovač
+    Dim iniT As New workIni.IniReader(My.Application.Info.DirectoryPath & "\Tasks.ini") 'Ini pro plánovač
 
     ''' <summary>
     ''' aktivováno gates the program and download actions. povolit enables the trigger test on each
@@ -25,6 +25,16 @@ Partial Public Class Form1
     Dim provéstAkci As Boolean
 
     Dim UložitPlán As String
+
+    ''' <summary>
+    ''' The four characters that a decoded key line of myGold.act must give for this program:
+    ''' product code "55" and version 5.0.
+    ''' </summary>
+    Dim oznaceniprogramu As String = "5550"
+    Dim pcverze As String = "5.0"
+    Dim actPokusůZkývá As Integer = 20
+    Dim CommandInputArg As String
+    Dim MYjumplist As Microsoft.WindowsAPICodePack.Taskbar.JumpList
 
     Friend WithEvents btnKonecPlánu As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents btnSave As ComponentFactory.Krypton.Toolkit.KryptonButton
@@ -151,7 +161,7 @@ Partial Public Class Form1
     'Tlačítka
 #Region "Application/Save Button"
 
-    Private Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
 
         ' FileName is cleared first so that an empty name afterwards means the dialog was
         ' cancelled, and the previous text is left as it was.
@@ -162,7 +172,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
 
         ' An empty FileName after the dialog closes means it was cancelled, so tbUpřesnění2 is not
         ' changed.
@@ -182,7 +192,7 @@ Partial Public Class Form1
     ''' This runs on every tick. It shows the clock, tests the selected trigger while povolit is
     ''' set, and runs the chosen action once provéstAkci is set.
     ''' </summary>
-    Private Sub timProcess_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub timProcess_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timProcess.Tick
 
         'Zobrazení datumu a času
         lblStav.Text = Now
@@ -341,7 +351,7 @@ Partial Public Class Form1
 
                 ElseIf btnAkceHudba.Checked = True Then
                     'Hrát hudbu/video
-                    ini.Write("Stat", "Hub", ini.ReadInteger("Stat", "Hub", 0) + 1)
+                    ini.Write("Stat", "Hud", ini.ReadInteger("Stat", "Hud", 0) + 1)
                     AxWindowsMediaPlayer1.URL = tbUpřesnění1.Text
                     AxWindowsMediaPlayer1.settings.volume = 100
 
@@ -419,7 +429,7 @@ Partial Public Class Form1
     'Plánovač
 #Region "Plánovač"
 
-    Private Sub KryptonButton4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub KryptonButton4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton4.Click
 
         If tbUložit.Text = "" Then
             MsgBox("Nezadali jste název úlohy")

@@ -357,7 +357,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub btnStartPlánu_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnStartPlánu_Click(sender As System.Object, e As System.EventArgs) Handles btnStartPlánu.Click
         XtraTabControl2.SelectedTabPage = TabTask
 
         ' The handler checks Enabled itself and beeps instead of acting when the button is
@@ -370,7 +370,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub btnKonecPlánu_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnKonecPlánu_Click(sender As System.Object, e As System.EventArgs) Handles btnKonecPlánu.Click
         XtraTabControl2.SelectedTabPage = TabTask
         If (btnKonecPlánu.Enabled = True) Then
             StopPlánu()
@@ -379,7 +379,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub lbUloženéÚlohy_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub lbUloženéÚlohy_TextChanged(sender As System.Object, e As System.EventArgs) Handles lbUloženéÚlohy.TextChanged
         ' The selected list text names the section to read. Each action's click handler is called
         ' with Nothing for sender and e, so those handlers must not use them.
         Dim načtenáAkce As String = iniT.ReadString(lbUloženéÚlohy.Text, "Action", Nothing)
@@ -485,7 +485,7 @@ Partial Public Class Form1
     ''' Marks the settings as unsaved, then writes the selected preset task name to key
     ''' Item&lt;n&gt;Name in section JumpList, where n comes from numJumpList.
     ''' </summary>
-    Private Sub KryptonButton5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub KryptonButton5_Click(sender As System.Object, e As System.EventArgs) Handles KryptonButton5.Click
         panSetZměny.StateCommon.Back.Color1 = Color.FromArgb(255, 192, 255)
         KryptonLabel24.Text = "Stav nastavení: Neuložené změny"
         btnSetSave.Visible = True
@@ -510,7 +510,7 @@ Partial Public Class Form1
         Next
     End Sub
 
-    Private Sub KryptonButton6_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub KryptonButton6_Click(sender As System.Object, e As System.EventArgs) Handles KryptonButton6.Click
         panSetZměny.StateCommon.Back.Color1 = Color.FromArgb(255, 192, 255)
         KryptonLabel24.Text = "Stav nastavení: Neuložené změny"
         btnSetSave.Visible = True

@@ -6,7 +6,18 @@ Imports Microsoft.WindowsAPICodePack.Taskbar
 Partial Public Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub Form1_Shown(sender As Object, e As System.EventArgs)
+    Private Sub Form1_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+        'Nastavení uložená tlačítkem Uložit změny a při zavření okna
+        numOpacity.Value = ini.ReadInteger("General", "Opac", numOpacity.Value)
+        Me.Opacity = numOpacity.Value / 100
+        chbOnTop.Checked = ini.ReadBoolean("General", "OnTop", chbOnTop.Checked)
+        chbInTask.Checked = ini.ReadBoolean("General", "OnTask", chbInTask.Checked)
+        chbHideToSysTray.Checked = ini.ReadBoolean("General", "HideToSysTray", chbHideToSysTray.Checked)
+        Me.Location = New Point(ini.ReadInteger("General", "LocX", Me.Location.X), ini.ReadInteger("General", "LocY", Me.Location.Y))
+        Me.Size = New Size(ini.ReadInteger("General", "SizX", Me.Size.Width), ini.ReadInteger("General", "SizY", Me.Size.Height))
+    End Sub
+
+    Private Sub Form1_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         'Program
         Try
             ' Creating and then deleting a folder named after the current month number (1 to 12)
@@ -145,7 +156,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub Form1_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         'Pokud není okno ve full-screenu, maximalizovaném, minimalizovaném nebo přichycuje okno vždy na polovinu obrazovky, tak ukládej polohu a velost okna
         If (Me.Size.Width = My.Computer.Screen.WorkingArea.Width And Me.Size.Height = My.Computer.Screen.WorkingArea.Height) Then
         ElseIf Me.WindowState = FormWindowState.Maximized Then
