@@ -211,7 +211,7 @@ Partial Public Class Form1
 
 #Region "Kontrola stavu"
             'POKUD tbČasČas = time
-            If rbTime.Checked = True And tbČasČas.Text = TimeOfDay Then
+            If rbTime.Checked = True AndAlso tbČasČas.Text = TimeOfDay Then
 
                 provéstAkci = True
                 povolit = False

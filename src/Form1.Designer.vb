@@ -1159,7 +1159,7 @@ Partial Class Form1
 		'
 		Me.tbDatumDatum.Enabled = False
 		Me.tbDatumDatum.Location = New System.Drawing.Point(126, 64)
-		Me.tbDatumDatum.Mask = "00.00.0000"
+		Me.tbDatumDatum.Mask = "00\.00\.0000"
 		Me.tbDatumDatum.Name = "tbDatumDatum"
 		Me.tbDatumDatum.Size = New System.Drawing.Size(79, 20)
 		Me.tbDatumDatum.TabIndex = 9

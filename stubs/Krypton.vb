@@ -329,6 +329,16 @@ Namespace ComponentFactory.Krypton.Toolkit
 
     Public Class KryptonMaskedTextBox
         Inherits MaskedTextBox
+
+        ''' <summary>Nothing clears the text, as it does in Windows Forms on Windows.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = If(value, "")
+            End Set
+        End Property
     End Class
 
     Public Class KryptonComboBox

@@ -1,0 +1,264 @@
+''' <summary>One test a job of ../shared/jobs.md, through Form1 as the program shows it.</summary>
+Public Class JobTests
+    Inherits Ui
+
+    Private Const Refusal As String = "Tuto funkci nelze použít, protože máte neaktivovaný program."
+
+    <Fact>
+    Public Sub Job01_StartShowsFiveTabsUnactivatedAndLocked()
+        Dim form = Start(unlocked:=False)
+        Assert.Equal(5, form.XtraTabControl2.TabCount)
+        Assert.StartsWith("Program ještě nebyl aktivován", form.lblStavAktivace.Text)
+        Assert.Equal(Color.FromArgb(255, 128, 255), form.panAktiv.StateCommon.Back.Color1)
+        Assert.False(form.Enabled)
+        Assert.True(WaitFor(Function() form.Enabled, 30))
+        Assert.Equal("100", form.ProgressBar1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Job02_EachStartIsCountedAndShown()
+        Start(unlocked:=False).Dispose()
+        Dim firstStart As String = Ini("Settings.ini").ReadString("Stat", "StLast", "")
+        Ini("Settings.ini").Write("Stat", "Zpr", 3)
+        Dim form = Start(unlocked:=False)
+        Assert.Equal("2", form.lblStatSumStart.Text)
+        Assert.Equal(firstStart, form.lblStatLastStart.Text)
+        Assert.Equal("Zobrazit zprávu: 3", form.lblZpr.Text)
+        Assert.Equal("Vypnout počítač: 0", form.lblVyp.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Job03_UnwritableFolderDisablesTabs()
+        IO.File.WriteAllText(IO.Path.Combine(Folder, CStr(Now.Month)), "")
+        Dim form = Start(unlocked:=False)
+        Assert.Contains(Messages, Function(m) m.StartsWith("Chyba 53/001- Přístup odepřen"))
+        Assert.Equal({True, False, False, False, True}, Enumerable.Range(0, 5).Select(Function(i) form.XtraTabControl2.TabPages(i).PageEnabled).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Job04_UpdateCheckShowsNewerVersionOrFailure()
+        Dim form = Start(unlocked:=False)
+        form.XtraTabControl2.SelectedTabPage = form.TabHome
+        Assert.True(WaitFor(Function() Not form.bgwActDateDown.IsBusy, 30))
+        Assert.True(WaitFor(Function() form.lblWebVerze.Text = "Nepodařilo se zjistit, zkuste to prosím později", 5))
+        IO.File.WriteAllText(IO.Path.Combine(Folder, "dwn.txt"), "5.1" & vbCrLf)
+        Assert.True(WaitFor(Function() form.lblWebVerze.Text = "5.1", 5))
+        Assert.True(form.btnStáhnouNovouVerzi.Visible)
+        Assert.Equal("5.0", form.lblPcVerze.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Job05_TimePlanRunsItsActionOnce()
+        Dim form = Start()
+        Click(form.btnAkceZpráva)
+        Type(form.tbUpřesnění1, "Čas na přestávku")
+        Click(form.rbTime)
+        Type(form.tbČasČas, Now.AddSeconds(3).ToString("HH:mm:ss"))
+        Click(form.btnStartPlánu)
+        Assert.False(form.btnAkceWeb.Enabled)
+        Assert.False(form.rbDateAndTime.Enabled)
+        Assert.Equal("Zastavit plán", form.btnKonecPlánu.Text)
+        Dim clock As String = form.lblStav.Text
+        Assert.True(WaitFor(Function() form.lblStav.Text <> clock, 3))
+        Assert.True(WaitFor(Function() form.btnKonecPlánu.Text = "Zadat nový plán", 10))
+        Pump(2500)
+        Assert.Equal({"Čas na přestávku"}, Messages)
+        Assert.Equal(1, Ini("Settings.ini").ReadInteger("Stat", "Zpr", 0))
+    End Sub
+
+    <Fact>
+    Public Sub Job05a_ShutdownGoesToTheShutdownCommand()
+        Dim form = Start()
+        Click(form.btnAkceVypnout)
+        Click(form.rbTime)
+        Type(form.tbČasČas, Now.AddSeconds(2).ToString("HH:mm:ss"))
+        Click(form.btnStartPlánu)
+        Assert.True(WaitFor(Function() LoggedCommands().Contains("shutdown -s -t 00"), 10))
+        Assert.Equal(1, Ini("Settings.ini").ReadInteger("Stat", "Vyp", 0))
+    End Sub
+
+    <Fact>
+    Public Sub Job06_GatedActionsAndCountdownAreRefused()
+        Dim form = Start()
+        Click(form.btnAkceProgram)
+        Assert.Equal({Refusal & vbNewLine & "Chctete se dozvědět, jak zdarma program aktivovat?"}, Messages.Select(Function(m) m.Replace(vbCrLf, vbNewLine)))
+        Assert.True(form.btnAkceVypnout.Checked)
+        Assert.False(form.btnAkceProgram.Checked)
+        Click(form.rbCountdown)
+        Assert.Equal(2, Messages.Count)
+        Assert.True(form.rbTime.Checked)
+        Assert.False(form.rbCountdown.Checked)
+    End Sub
+
+    <Fact>
+    Public Sub Job07_SavePresetWritesItsSection()
+        Dim form = Start()
+        Click(form.btnAkceWeb)
+        Type(form.tbUpřesnění1, "http://example.cz/")
+        Click(form.rbTime)
+        Type(form.tbČasČas, "23:59:59")
+        Type(form.tbUložit, "Večerní zprávy")
+        Click(form.KryptonButton4)
+        Dim tasks = Ini("Tasks.ini")
+        Assert.Equal("btnAkceWeb", tasks.ReadString("Večerní zprávy", "Action", ""))
+        Assert.True(tasks.ReadBoolean("Večerní zprávy", "rbTime", False))
+        Assert.Equal("23:59:59", tasks.ReadString("Večerní zprávy", "tbČasČas", ""))
+        Assert.Equal("http://example.cz/", tasks.ReadString("Večerní zprávy", "tbUpřesnění1", ""))
+        Assert.Contains("Večerní zprávy", form.lbUloženéÚlohy.Items.Cast(Of String))
+        Assert.Contains("Večerní zprávy", form.lbJumpList.Items.Cast(Of String))
+        Assert.True(form.btnStartPlánu.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub Job08_ChoosingAPresetFillsTheForm()
+        Dim tasks = Ini("Tasks.ini")
+        tasks.Write("Ráno", "Action", "btnAkceZpráva")
+        tasks.Write("Ráno", "rbTime", True)
+        tasks.Write("Ráno", "tbČasČas", "06:30:00")
+        tasks.Write("Ráno", "tbUpřesnění1", "Vstávat")
+        Dim form = Start()
+        form.lbUloženéÚlohy.SelectedItem = "Ráno"
+        Pump(50)
+        Assert.True(form.btnAkceZpráva.Checked)
+        Assert.True(form.rbTime.Checked)
+        Assert.Equal("06:30:00", form.tbČasČas.Text)
+        Assert.Equal("Vstávat", form.tbUpřesnění1.Text)
+        Assert.True(form.tbUpřesnění1.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub Job09_CommandLineStartsTheNamedPreset()
+        Dim tasks = Ini("Tasks.ini")
+        tasks.Write("Vypnout večer", "Action", "btnAkceVypnout")
+        tasks.Write("Vypnout večer", "rbTime", True)
+        tasks.Write("Vypnout večer", "tbČasČas", Now.AddSeconds(10).ToString("HH:mm:ss"))
+        Using program = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(Folder, "GoldTimeOff.exe") & """ ""Vypnout večer""") With {.UseShellExecute = False})
+            Try
+                Assert.True(WaitFor(Function() LoggedCommands().Contains("shutdown -s -t 00"), 30))
+            Finally
+                program.Kill()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job10_WrongKeyIsRefused()
+        Dim form = Start()
+        form.XtraTabControl2.SelectedTabPage = form.TabActivation
+        Type(form.tbActOverMail, "novak@example.cz")
+        Type(form.tbActOverKlic, "1234567890123456")
+        Click(form.btnOverKlic)
+        Assert.Equal("Chybný aktivační klíč", form.lblActOverKlice.Text)
+        Assert.Equal("", Ini("Settings.ini").ReadString("LastReg", "Key", ""))
+    End Sub
+
+    <Fact>
+    Public Sub Job11_ListedKeyShowsItsProgramAndVersion()
+        Using KeyFile.Holding(EasyStartKey)
+            Dim form = Start()
+            form.XtraTabControl2.SelectedTabPage = form.TabActivation
+            Pump(50)
+            Assert.Equal({EasyStartKey}, form.KryptonListBox1.Items.Cast(Of String))
+            form.KryptonListBox1.SelectedIndex = 0
+            Assert.Equal("Gold! EasyStart 1.2", form.lblAktivovanýProgram.Text)
+            Assert.StartsWith("Program ještě nebyl aktivován", form.lblStavAktivace.Text)
+        End Using
+    End Sub
+
+    ''' <summary>A key line of another product (EasyStart 1.2): listed, never this program's key.</summary>
+    Friend Const EasyStartKey As String = "1012-3456-7819-1230"
+
+    <Fact>
+    Public Sub Job12_SettingsAreAppliedSavedAndRestored()
+        Dim form = Start()
+        form.XtraTabControl2.SelectedTabPage = form.TabSettings
+        Click(form.chbOnTop)
+        Assert.True(form.TopMost)
+        Assert.Equal("Stav nastavení: Neuložené změny", form.KryptonLabel24.Text)
+        form.numOpacity.Value = 80
+        Assert.Equal(0.8, form.Opacity, 2)
+        Click(form.chbHideToSysTray)
+        Click(form.btnSetSave)
+        Assert.Equal("Stav nastavení: Změny uloženy", form.KryptonLabel24.Text)
+        form.Dispose()
+
+        form = Start()
+        Assert.Equal(80, form.numOpacity.Value)
+        Assert.Equal(0.8, form.Opacity, 2)
+        Assert.True(form.chbOnTop.Checked AndAlso form.TopMost)
+        Assert.True(form.chbHideToSysTray.Checked)
+        Assert.Equal("Stav nastavení: Žádné změny", form.KryptonLabel24.Text)
+        form.Activate()
+        Pump(300)
+        form.WindowState = FormWindowState.Minimized
+        Assert.True(WaitFor(Function() Not form.Visible, 5))
+        Assert.True(form.niNotify.Visible)
+        GetType(NotifyIcon).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.niNotify, {EventArgs.Empty})
+        Assert.True(form.Visible)
+        Assert.Equal(FormWindowState.Normal, form.WindowState)
+    End Sub
+
+    <Fact>
+    Public Sub Job13_JumpListGetsTheSlotsAndTheActivationLink()
+        Ini("Tasks.ini").Write("Ráno", "Action", "btnAkceVypnout")
+        Dim form = Start()
+        form.XtraTabControl2.SelectedTabPage = form.TabSettings
+        form.lbJumpList.SelectedItem = "Ráno"
+        form.numJumpList.Value = 2
+        Click(form.KryptonButton5)
+        Assert.Contains(vbNewLine & "2: Ráno", form.lblNáhledJumplistu.Text)
+        Assert.Contains(vbNewLine & "1: -", form.lblNáhledJumplistu.Text)
+        Dim taskbar As New IO.StringWriter
+        Dim output = Console.Out
+        Console.SetOut(taskbar)
+        Try
+            Click(form.btnSetSave)
+        Finally
+            Console.SetOut(output)
+        End Try
+        Dim program As String = GetType(Gold_TimeOff.Form1).Assembly.Location
+        Assert.Equal({"[Připojené akce]", "Ráno" & vbTab & program & vbTab & """Ráno""", "[Úkoly]", "Aktivovat program" & vbTab & program & vbTab & "actme", ""},
+                     taskbar.ToString().Split({Environment.NewLine}, StringSplitOptions.None))
+    End Sub
+
+    <Fact>
+    Public Sub Job14_ClosingSavesTheWindowAndKeepsARunningPlanOnNo()
+        Dim form = Start()
+        form.Location = New Point(30, 40)
+        form.Close()
+        Assert.Equal(30, Ini("Settings.ini").ReadInteger("General", "LocX", 0))
+        form = Start()
+        Assert.Equal(New Point(30, 40), form.Location)
+        Click(form.btnAkceVypnout)
+        Click(form.rbTime)
+        Type(form.tbČasČas, "23:59:59")
+        Click(form.btnStartPlánu)
+        form.Close()
+        Assert.Contains(Messages, Function(m) m.StartsWith("Uzavřením tohoto okna dojde k zastavení plánu."))
+        Assert.True(form.Visible)
+        Assert.False(form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub Job16_ActivateButtonOpensTheActivationTab()
+        Dim form = Start()
+        form.XtraTabControl2.SelectedTabPage = form.TabHome
+        Click(form.btnAktivovat)
+        Assert.Same(form.TabActivation, form.XtraTabControl2.SelectedTabPage)
+    End Sub
+End Class
+
+''' <summary>The activation key file where the program reads it, removed again afterwards.</summary>
+Friend Class KeyFile
+    Implements IDisposable
+    Friend Shared ReadOnly Path As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.System) & IO.Path.DirectorySeparatorChar, "myGold.act")
+
+    Public Shared Function Holding(ParamArray lines As String()) As KeyFile
+        IO.File.WriteAllLines(Path, lines)
+        Return New KeyFile
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        IO.File.Delete(Path)
+    End Sub
+End Class
