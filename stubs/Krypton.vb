@@ -131,6 +131,12 @@ Namespace ComponentFactory.Krypton.Toolkit
     Public Class KryptonForm
         Inherits Form
         Public ReadOnly Property StateInactive As New PaletteFormState
+
+        ''' <summary>
+        ''' Kept, not applied: Mono's fonts are wider than the ones the designer measured, and scaling
+        ''' by them would push the window past its MaximumSize. The designer's geometry stays.
+        ''' </summary>
+        Public Shadows Property AutoScaleMode As AutoScaleMode
     End Class
 
     Public Class KryptonManager
@@ -173,6 +179,12 @@ Namespace ComponentFactory.Krypton.Toolkit
             Padding = New Padding(1)
             BackColor = Color.FromArgb(160, 170, 185)
             Controls.Add(Panel)
+        End Sub
+
+        ''' <summary>The panel follows at once, so that children anchored to it keep their places.</summary>
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            Panel.Bounds = DisplayRectangle
+            MyBase.OnSizeChanged(e)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -361,6 +373,11 @@ Namespace ComponentFactory.Krypton.Toolkit
 
     Public Class KryptonTrackBar
         Inherits TrackBar
+
+        Public Sub New()
+            AutoSize = False
+        End Sub
+
         Public Property BackStyle As PaletteBackStyle
         Public Property DrawBackground As Boolean
         Public Property PaletteMode As PaletteMode
