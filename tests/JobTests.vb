@@ -50,10 +50,7 @@ Public Class JobTests
     <Fact>
     Public Sub Job05_TimePlanRunsItsActionOnce()
         Dim form = Start()
-        Click(form.btnAkceZpráva)
-        Type(form.tbUpřesnění1, "Čas na přestávku")
-        Click(form.rbTime)
-        Type(form.tbČasČas, Now.AddSeconds(3).ToString("HH:mm:ss"))
+        Plan(form, form.btnAkceZpráva, form.rbTime, Now.AddSeconds(3).ToString("HH:mm:ss"), "Čas na přestávku")
         Click(form.btnStartPlánu)
         Assert.False(form.btnAkceWeb.Enabled)
         Assert.False(form.rbDateAndTime.Enabled)
@@ -69,9 +66,7 @@ Public Class JobTests
     <Fact>
     Public Sub Job05a_ShutdownGoesToTheShutdownCommand()
         Dim form = Start()
-        Click(form.btnAkceVypnout)
-        Click(form.rbTime)
-        Type(form.tbČasČas, Now.AddSeconds(2).ToString("HH:mm:ss"))
+        Plan(form, form.btnAkceVypnout, form.rbTime, Now.AddSeconds(2).ToString("HH:mm:ss"))
         Click(form.btnStartPlánu)
         Assert.True(WaitFor(Function() LoggedCommands().Contains("shutdown -s -t 00"), 10))
         Assert.Equal(1, Ini("Settings.ini").ReadInteger("Stat", "Vyp", 0))
@@ -81,7 +76,7 @@ Public Class JobTests
     Public Sub Job06_GatedActionsAndCountdownAreRefused()
         Dim form = Start()
         Click(form.btnAkceProgram)
-        Assert.Equal({Refusal & vbNewLine & "Chctete se dozvědět, jak zdarma program aktivovat?"}, Messages.Select(Function(m) m.Replace(vbCrLf, vbNewLine)))
+        Assert.Equal({Refusal & vbCrLf & "Chctete se dozvědět, jak zdarma program aktivovat?"}, Messages)
         Assert.True(form.btnAkceVypnout.Checked)
         Assert.False(form.btnAkceProgram.Checked)
         Click(form.rbCountdown)
@@ -93,10 +88,7 @@ Public Class JobTests
     <Fact>
     Public Sub Job07_SavePresetWritesItsSection()
         Dim form = Start()
-        Click(form.btnAkceWeb)
-        Type(form.tbUpřesnění1, "http://example.cz/")
-        Click(form.rbTime)
-        Type(form.tbČasČas, "23:59:59")
+        Plan(form, form.btnAkceWeb, form.rbTime, "23:59:59", "http://example.cz/")
         Type(form.tbUložit, "Večerní zprávy")
         Click(form.KryptonButton4)
         Dim tasks = Ini("Tasks.ini")
@@ -111,11 +103,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job08_ChoosingAPresetFillsTheForm()
-        Dim tasks = Ini("Tasks.ini")
-        tasks.Write("Ráno", "Action", "btnAkceZpráva")
-        tasks.Write("Ráno", "rbTime", True)
-        tasks.Write("Ráno", "tbČasČas", "06:30:00")
-        tasks.Write("Ráno", "tbUpřesnění1", "Vstávat")
+        SavePreset("Ráno", "Action", "btnAkceZpráva", "rbTime", True, "tbČasČas", "06:30:00", "tbUpřesnění1", "Vstávat")
         Dim form = Start()
         form.lbUloženéÚlohy.SelectedItem = "Ráno"
         Pump(50)
@@ -128,10 +116,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job09_CommandLineStartsTheNamedPreset()
-        Dim tasks = Ini("Tasks.ini")
-        tasks.Write("Vypnout večer", "Action", "btnAkceVypnout")
-        tasks.Write("Vypnout večer", "rbTime", True)
-        tasks.Write("Vypnout večer", "tbČasČas", Now.AddSeconds(15).ToString("HH:mm:ss"))
+        SavePreset("Vypnout večer", "Action", "btnAkceVypnout", "rbTime", True, "tbČasČas", Now.AddSeconds(15).ToString("HH:mm:ss"))
         Using program = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(Folder, "GoldTimeOff.exe") & """ ""Vypnout večer""") With {.UseShellExecute = False})
             Try
                 Assert.True(WaitFor(Function() LoggedCommands().Contains("shutdown -s -t 00"), 45))
@@ -201,7 +186,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job13_JumpListGetsTheSlotsAndTheActivationLink()
-        Ini("Tasks.ini").Write("Ráno", "Action", "btnAkceVypnout")
+        SavePreset("Ráno", "Action", "btnAkceVypnout")
         Dim form = Start()
         Dim taskbarButtons = Microsoft.WindowsAPICodePack.Taskbar.TaskbarManager.Instance.ThumbnailToolbars.Buttons
         Assert.Equal({"Spustit plánovanou úlohu", "Zastavit plánovanou úlohu"}, taskbarButtons.Skip(taskbarButtons.Count - 2).Select(Function(b) b.Tooltip))
@@ -232,9 +217,7 @@ Public Class JobTests
         Assert.Equal(30, Ini("Settings.ini").ReadInteger("General", "LocX", 0))
         form = Start()
         Assert.Equal(New Point(30, 40), form.Location)
-        Click(form.btnAkceVypnout)
-        Click(form.rbTime)
-        Type(form.tbČasČas, "23:59:59")
+        Plan(form, form.btnAkceVypnout, form.rbTime, "23:59:59")
         Click(form.btnStartPlánu)
         form.Close()
         Assert.Contains(Messages, Function(m) m.StartsWith("Uzavřením tohoto okna dojde k zastavení plánu."))

@@ -4,16 +4,6 @@ Public Class RuleTests
 
     Private Const NotStarted As String = "Plán nebyl spuštěn, protože některé ze vstupních informací jsou chybné nebo chybí"
 
-    ''' <summary>Chooses an action, a condition and its fields, as the user does.</summary>
-    Private Shared Sub Plan(form As Gold_TimeOff.Form1, action As Control, condition As Control, ParamArray fields As String())
-        Click(action)
-        Click(condition)
-        Dim boxes As Control() = If(condition Is form.rbTime, New Control() {form.tbČasČas, form.tbUpřesnění1}, New Control() {form.tbDatumDatum, form.tbDatumČas, form.tbUpřesnění1})
-        For i As Integer = 0 To fields.Length - 1
-            If boxes(i).Enabled Then Type(boxes(i), fields(i))
-        Next
-    End Sub
-
     <Fact>
     Public Sub InvalidPlansAreRefusedAndLeaveTheInputsOpen()
         Dim form = Start()
@@ -87,12 +77,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub LoadingADateAndTimePresetFillsItsFields()
-        Dim tasks = Ini("Tasks.ini")
-        tasks.Write("Silvestr", "Action", "btnAkceWeb")
-        tasks.Write("Silvestr", "rbDateAndTime", True)
-        tasks.Write("Silvestr", "tbDatumDatum", "31.12.2026")
-        tasks.Write("Silvestr", "tbDatumČas", "23:59:00")
-        tasks.Write("Silvestr", "tbUpřesnění1", "http://example.cz/")
+        SavePreset("Silvestr", "Action", "btnAkceWeb", "rbDateAndTime", True, "tbDatumDatum", "31.12.2026", "tbDatumČas", "23:59:00", "tbUpřesnění1", "http://example.cz/")
         Dim form = Start()
         form.lbUloženéÚlohy.SelectedItem = "Silvestr"
         Pump(50)

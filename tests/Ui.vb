@@ -83,6 +83,23 @@ Public MustInherit Class Ui
         Pump(20)
     End Sub
 
+    ''' <summary>Chooses an action, a condition and its fields, as the user does.</summary>
+    Protected Shared Sub Plan(form As Gold_TimeOff.Form1, action As Control, condition As Control, ParamArray fields As String())
+        Click(action)
+        Click(condition)
+        Dim boxes As Control() = If(condition Is form.rbTime, New Control() {form.tbČasČas, form.tbUpřesnění1}, New Control() {form.tbDatumDatum, form.tbDatumČas, form.tbUpřesnění1})
+        For i As Integer = 0 To fields.Length - 1
+            If boxes(i).Enabled Then Type(boxes(i), fields(i))
+        Next
+    End Sub
+
+    ''' <summary>Writes a preset's section to the tasks file, as "Přidat" does: key, value, key, value…</summary>
+    Protected Shared Sub SavePreset(name As String, ParamArray keysAndValues As Object())
+        For i As Integer = 0 To keysAndValues.Length - 1 Step 2
+            Ini("Tasks.ini").Write(name, CStr(keysAndValues(i)), keysAndValues(i + 1))
+        Next
+    End Sub
+
     Protected Shared Function Ini(name As String) As Gold_TimeOff.workIni.IniReader
         Return New Gold_TimeOff.workIni.IniReader(IO.Path.Combine(Folder, name))
     End Function
