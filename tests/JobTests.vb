@@ -37,9 +37,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job04_UpdateCheckShowsNewerVersionOrFailure()
-        Dim form = Start(unlocked:=False)
-        form.XtraTabControl2.SelectedTabPage = form.TabHome
-        Assert.True(WaitFor(Function() Not form.bgwActDateDown.IsBusy, 30))
+        Dim form = StartUpdateCheck()
         Assert.True(WaitFor(Function() form.lblWebVerze.Text = "Nepodařilo se zjistit, zkuste to prosím později", 5))
         IO.File.WriteAllText(IO.Path.Combine(Folder, "dwn.txt"), "5.1" & vbCrLf)
         Assert.True(WaitFor(Function() form.lblWebVerze.Text = "5.1", 5))

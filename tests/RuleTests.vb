@@ -108,9 +108,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub SameVersionHidesTheDownloadButton()
-        Dim form = Start(unlocked:=False)
-        form.XtraTabControl2.SelectedTabPage = form.TabHome
-        Assert.True(WaitFor(Function() Not form.bgwActDateDown.IsBusy, 30))
+        Dim form = StartUpdateCheck()
         IO.File.WriteAllText(IO.Path.Combine(Folder, "dwn.txt"), "5.0")
         Assert.True(WaitFor(Function() form.lblWebVerze.Text = "5.0", 5))
         Assert.False(form.btnStáhnouNovouVerzi.Visible)

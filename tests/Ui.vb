@@ -53,6 +53,14 @@ Public MustInherit Class Ui
         Return form
     End Function
 
+    ''' <summary>A new Form1 on its Home tab, once its background update download has ended.</summary>
+    Protected Function StartUpdateCheck() As Gold_TimeOff.Form1
+        Dim form = Start(unlocked:=False)
+        form.XtraTabControl2.SelectedTabPage = form.TabHome
+        Assert.True(WaitFor(Function() Not form.bgwActDateDown.IsBusy, 30))
+        Return form
+    End Function
+
     Protected Shared Sub Pump(milliseconds As Integer)
         Dim until As Date = Now.AddMilliseconds(milliseconds)
         Do
