@@ -89,7 +89,8 @@ Namespace workIni
         Public Function GetSectionNames() As String()
             Dim names As New List(Of String)
             For Each line As String In Lines()
-                If SectionOf(line) IsNot Nothing Then names.Add(SectionOf(line))
+                Dim name As String = SectionOf(line)
+                If name IsNot Nothing Then names.Add(name)
             Next
             Return names.ToArray()
         End Function
