@@ -174,10 +174,10 @@ Public Class JobTests
         form.WindowState = FormWindowState.Minimized
         Assert.True(WaitFor(Function() Not form.Visible OrElse form.WindowState = FormWindowState.Minimized, 5))
         ' Minimising moves the focus away, which raises Deactivate, where the window manager does so.
-        If form.Visible Then GetType(Form).GetMethod("OnDeactivate", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {EventArgs.Empty})
+        If form.Visible Then Raise(form, GetType(Form), "OnDeactivate")
         Assert.False(form.Visible)
         Assert.True(form.niNotify.Visible)
-        GetType(NotifyIcon).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.niNotify, {EventArgs.Empty})
+        Raise(form.niNotify, GetType(NotifyIcon), "OnClick")
         Assert.True(form.Visible)
         Assert.Equal(FormWindowState.Normal, form.WindowState)
     End Sub

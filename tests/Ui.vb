@@ -81,8 +81,13 @@ Public MustInherit Class Ui
     ''' <summary>Clicks a control the user can reach.</summary>
     Protected Shared Sub Click(control As Control)
         Assert.True(control.Enabled AndAlso control.Visible, control.Name & " cannot be clicked")
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+        Raise(control, GetType(Control), "OnClick")
         Pump(50)
+    End Sub
+
+    ''' <summary>Calls a protected event-raising method such as OnClick, as the toolkit does on input.</summary>
+    Protected Shared Sub Raise(target As Object, declaringType As Type, onMethod As String)
+        declaringType.GetMethod(onMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
 
     Protected Shared Sub Type(box As Control, text As String)
