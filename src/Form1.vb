@@ -115,10 +115,9 @@ Partial Public Class Form1
         ElseIf CommandInputArg <> "" Then
             XtraTabControl2.SelectedTabPage = TabTask
             lbUloženéÚlohy.Text = CommandInputArg
-            ' StartPlánu is called directly: the activation lock above may have disabled the form,
-            ' and with it the start button that btnStartPlánu_Click checks. It runs before the
-            ' saved task list is filled below.
-            StartPlánu()
+            ' The handler runs with sender and e as Nothing, so it must not rely on them. It also
+            ' runs before the saved task list is filled below.
+            btnStartPlánu_Click(Nothing, Nothing)
         End If
 
         'Načítání úloh a položek JumpListu

@@ -113,15 +113,18 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job09_CommandLineStartsTheNamedPreset()
-        SavePreset("Vypnout večer", "Action", "btnAkceVypnout", "rbTime", True, "tbČasČas", Now.AddSeconds(15).ToString("HH:mm:ss"))
-        Using program = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(Folder, "GoldTimeOff.exe") & """ ""Vypnout večer""") With {.UseShellExecute = False})
-            Try
-                Assert.True(WaitFor(Function() LoggedCommands().Contains("shutdown -s -t 00"), 45))
-            Finally
-                program.Kill()
-            End Try
-        End Using
+    Public Sub Job09_CommandLineLoadsThePresetAndStartsItOnlyAfterTheLock()
+        ' The program takes its last argument as the preset's name: in the tests, the runner's.
+        Dim time As String = Now.AddSeconds(25).ToString("HH:mm:ss")
+        SavePreset(Environment.GetCommandLineArgs().Last(), "Action", "btnAkceVypnout", "rbTime", True, "tbČasČas", time)
+        Dim form = Start(unlocked:=False)
+        Assert.Same(form.TabTask, form.XtraTabControl2.SelectedTabPage)
+        Assert.True(form.btnAkceVypnout.Checked AndAlso form.rbTime.Checked)
+        Assert.Equal(time, form.tbČasČas.Text)
+        Assert.True(WaitFor(Function() form.Enabled, 30))
+        Assert.True(form.btnStartPlánu.Enabled, "the plan started behind the lock")
+        Click(form.btnStartPlánu)
+        Assert.True(WaitFor(Function() LoggedCommands().Contains("shutdown -s -t 00"), 30))
     End Sub
 
     <Fact>
