@@ -42,6 +42,15 @@ Namespace workIni
             Return found
         End Function
 
+        ''' <summary>Writes the lines back; where the file can't be written, it stays as it is.</summary>
+        Private Sub Save(ByVal all As List(Of String))
+            Try
+                IO.File.WriteAllLines(path, all, Text.Encoding.UTF8)
+            Catch ex As UnauthorizedAccessException
+            Catch ex As IO.IOException
+            End Try
+        End Sub
+
         Public Function ReadString(ByVal section As String, ByVal key As String, ByVal defaultValue As String) As String
             Dim all As List(Of String) = Lines()
             Dim i As Integer = Find(all, section, key, Nothing)
@@ -74,7 +83,7 @@ Namespace workIni
                 all.Add("[" & section & "]")
                 all.Add(line)
             End If
-            IO.File.WriteAllLines(path, all, Text.Encoding.UTF8)
+            Save(all)
         End Sub
 
         Public Sub DeleteKey(ByVal section As String, ByVal key As String)
@@ -82,7 +91,7 @@ Namespace workIni
             Dim i As Integer = Find(all, section, key, Nothing)
             If i < 0 Then Return
             all.RemoveAt(i)
-            IO.File.WriteAllLines(path, all, Text.Encoding.UTF8)
+            Save(all)
         End Sub
 
         ''' <summary>The section names in file order.</summary>

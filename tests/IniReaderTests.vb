@@ -19,6 +19,16 @@ Public Class IniReaderTests
         Assert.Equal(7, ini.ReadInteger("Jiná", "StSum", 7))
         Assert.Equal(7, ini.ReadInteger("Stat", "StLast", 7))
         Assert.Null(ini.ReadString("Stat", "Chybí", Nothing))
+
+        ' A write that can't be saved (a folder stands in the file's place) is dropped.
+        IO.File.Delete(path)
+        IO.Directory.CreateDirectory(path)
+        Try
+            ini.Write("Stat", "StSum", 4)
+            Assert.Equal(7, ini.ReadInteger("Stat", "StSum", 7))
+        Finally
+            IO.Directory.Delete(path)
+        End Try
     End Sub
 
     <Fact>

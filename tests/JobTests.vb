@@ -28,11 +28,14 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job03_UnwritableFolderDisablesTabs()
+    Public Sub Job03_UnwritableFolderDisablesTabsAndRunsOn()
         IO.File.WriteAllText(IO.Path.Combine(Folder, CStr(Now.Month)), "")
+        ' A folder in the settings file's place: a file that can't be written, even by root.
+        IO.Directory.CreateDirectory(IO.Path.Combine(Folder, "Settings.ini"))
         Dim form = Start(unlocked:=False)
         Assert.Contains(Messages, Function(m) m.StartsWith("Chyba 53/001- Přístup odepřen"))
         Assert.Equal({True, False, False, False, True}, Enumerable.Range(0, 5).Select(Function(i) form.XtraTabControl2.TabPages(i).PageEnabled).ToArray())
+        Assert.Equal({"1", "-?-", "Vypnout počítač: 0"}, {form.lblStatSumStart.Text, form.lblStatLastStart.Text, form.lblVyp.Text})
     End Sub
 
     <Fact>
