@@ -351,6 +351,15 @@ Namespace ComponentFactory.Krypton.Toolkit
                 MyBase.Text = If(value, "")
             End Set
         End Property
+
+        ''' <summary>
+        ''' A click focuses the box, as Mono does for a TextBox but not for a MaskedTextBox: after a
+        ''' message box the window may hold no focus, and the click alone would leave the box unfocused.
+        ''' </summary>
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            Focus()
+            MyBase.OnMouseDown(e)
+        End Sub
     End Class
 
     Public Class KryptonComboBox
