@@ -129,7 +129,7 @@ Partial Public Class Form1
 
     Private Sub btnStáhnouNovouVerzi_Click(sender As System.Object, e As System.EventArgs) Handles btnStáhnouNovouVerzi.Click
         Dim wbwTMP As New WebBrowser
-        wbwTMP.Url = New Uri("http://www.vendor-site.example/download/gto.exe")
+        wbwTMP.Url = New Uri("https://www.vendor-site.example/download/gto.exe")
     End Sub
 
     Private Sub timNeaktivováno_Tick(sender As System.Object, e As System.EventArgs) Handles timNeaktivováno.Tick
@@ -384,16 +384,16 @@ Partial Public Class Form1
                 KryptonLabel24.Text = "Stav nastavení: Neuložené změny"
                 btnSetSave.Visible = True
                 Refresh()
-                ' Opacity runs from 0 to 1, so a value of 85 gives 0.85. The new value is applied
-                ' right away, before it is saved.
-                Me.Opacity = numOpacity.Value / 100
             End If
+            ' Opacity runs from 0 to 1, so a value of 85 gives 0.85. The new value is applied
+            ' right away, before it is saved, and so is a return to the saved value.
+            Me.Opacity = numOpacity.Value / 100
         End If
     End Sub
 
     Private Sub KryptonButton3_Click(sender As System.Object, e As System.EventArgs) Handles KryptonButton3.Click
         Try
-            Process.Start("http:\\www.vendor-site.example")
+            Process.Start("http://www.vendor-site.example")
         Catch ex As Exception
 
         End Try

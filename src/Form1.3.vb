@@ -145,10 +145,11 @@ Partial Public Class Form1
     Private Sub tbUpřesnění1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles tbUpřesnění1.DragDrop
 
         Dim Sath As Array
-        ' "FileNameW" gives an array of dropped paths, and only the first one is used.
+        ' "FileNameW" gives an array of dropped paths, and only the first one is used. Dropped
+        ' text carries none, and leaves the field as it is.
         Sath = e.Data.GetData("FileNameW", False)
 
-        tbUpřesnění1.Text = Sath.GetValue(0)
+        If Sath IsNot Nothing Then tbUpřesnění1.Text = Sath.GetValue(0)
 
     End Sub
 
@@ -284,7 +285,11 @@ Partial Public Class Form1
                 End If
 
 
-            ElseIf chbObnovitOkno.Checked = True Then 'Etapový stav
+            End If
+
+            ' Checked apart from the trigger above, which for a date and time always takes its
+            ' own branch.
+            If chbObnovitOkno.Checked = True Then 'Etapový stav
 
                 Dim EtapOkna(0, 1) As Integer
                 If rbTime.Checked = True Then

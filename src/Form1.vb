@@ -22,9 +22,12 @@ Partial Public Class Form1
         Try
             ' Creating and then deleting a folder named after the current month number (1 to 12)
             ' probes write access to the program directory. If either step throws, tab pages 1 to
-            ' 3 are disabled.
-            My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\" & Now.Month)
-            My.Computer.FileSystem.DeleteDirectory(My.Application.Info.DirectoryPath & "\" & Now.Month, FileIO.DeleteDirectoryOption.DeleteAllContents)
+            ' 3 are disabled. A folder of that name that is already there is not the probe's, and
+            ' is left as it is.
+            If Not My.Computer.FileSystem.DirectoryExists(My.Application.Info.DirectoryPath & "\" & Now.Month) Then
+                My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\" & Now.Month)
+                My.Computer.FileSystem.DeleteDirectory(My.Application.Info.DirectoryPath & "\" & Now.Month, FileIO.DeleteDirectoryOption.DeleteAllContents)
+            End If
         Catch ex1 As Exception
             Dim MsgBoxGoWeb As Boolean
             MsgBoxGoWeb = MsgBox("Chyba 53/001- Přístup odepřen" & vbCrLf & "Chcete otevřít webovou stránku s řešením chyby?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes

@@ -29,6 +29,15 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job03_UnwritableFolderDisablesTabsAndRunsOn()
+        ' A folder of the probe's name that is already there is not the probe's to delete.
+        IO.Directory.CreateDirectory(IO.Path.Combine(Folder, CStr(Now.Month)))
+        IO.File.WriteAllText(IO.Path.Combine(Folder, CStr(Now.Month), "mine.txt"), "")
+        Start(unlocked:=False).Dispose()
+        Assert.Empty(Messages)
+        Assert.True(IO.File.Exists(IO.Path.Combine(Folder, CStr(Now.Month), "mine.txt")))
+        IO.Directory.Delete(IO.Path.Combine(Folder, CStr(Now.Month)), True)
+        IO.File.Delete(IO.Path.Combine(Folder, "Settings.ini"))
+
         IO.File.WriteAllText(IO.Path.Combine(Folder, CStr(Now.Month)), "")
         ' A folder in the settings file's place: a file that can't be written, even by root.
         IO.Directory.CreateDirectory(IO.Path.Combine(Folder, "Settings.ini"))
@@ -52,6 +61,9 @@ Public Class JobTests
     Public Sub Job05_TimePlanRunsItsActionOnce()
         Dim form = Start()
         Plan(form, form.btnAkceZpráva, form.rbTime, Now.AddSeconds(3).ToString("HH:mm:ss"), "Čas na přestávku")
+        ' Dropped text is no file: the details keep their text.
+        Raise(form.tbUpřesnění1, GetType(Control), "OnDragDrop", New DragEventArgs(New DataObject("Text", "ukázka"), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+        Assert.Equal("Čas na přestávku", form.tbUpřesnění1.Text)
         Click(form.btnStartPlánu)
         Assert.False(form.btnAkceWeb.Enabled)
         Assert.False(form.rbDateAndTime.Enabled)

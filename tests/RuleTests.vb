@@ -40,6 +40,15 @@ Public Class RuleTests
         Assert.True(form.btnStartPlánu.Enabled)
         Assert.True(form.btnAkceWeb.Enabled AndAlso form.rbTime.Enabled AndAlso form.tbDatumDatum.Enabled)
         Assert.False(form.tbDatumDatum.ReadOnly OrElse form.btnKonecPlánu.Enabled)
+
+        ' Asked to, the window is restored a minute before the date and time.
+        at = Now.AddSeconds(62)
+        Plan(form, form.btnAkceZpráva, form.rbDateAndTime, at.ToString("dd.MM.yyyy"), at.ToString("HH:mm:ss"), "Datum")
+        Click(form.chbObnovitOkno)
+        Click(form.btnStartPlánu)
+        form.WindowState = FormWindowState.Minimized
+        Assert.True(WaitFor(Function() form.WindowState = FormWindowState.Minimized, 2))
+        Assert.True(WaitFor(Function() form.WindowState = FormWindowState.Normal, 5), "the window stays minimised")
     End Sub
 
     <Fact>

@@ -86,8 +86,8 @@ Public MustInherit Class Ui
     End Sub
 
     ''' <summary>Calls a protected event-raising method such as OnClick, as the toolkit does on input.</summary>
-    Protected Shared Sub Raise(target As Object, declaringType As Type, onMethod As String)
-        declaringType.GetMethod(onMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    Protected Shared Sub Raise(target As Object, declaringType As Type, onMethod As String, Optional args As EventArgs = Nothing)
+        declaringType.GetMethod(onMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {If(args, EventArgs.Empty)})
     End Sub
 
     Protected Shared Sub Type(box As Control, text As String)
