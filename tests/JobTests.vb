@@ -30,15 +30,16 @@ Public Class JobTests
     <Fact>
     Public Sub Job03_UnwritableFolderDisablesTabsAndRunsOn()
         ' A folder of the probe's name that is already there is not the probe's to delete.
-        IO.Directory.CreateDirectory(IO.Path.Combine(Folder, CStr(Now.Month)))
-        IO.File.WriteAllText(IO.Path.Combine(Folder, CStr(Now.Month), "mine.txt"), "")
+        Dim probe As String = IO.Path.Combine(Folder, CStr(Now.Month))
+        IO.Directory.CreateDirectory(probe)
+        IO.File.WriteAllText(IO.Path.Combine(probe, "mine.txt"), "")
         Start(unlocked:=False).Dispose()
         Assert.Empty(Messages)
-        Assert.True(IO.File.Exists(IO.Path.Combine(Folder, CStr(Now.Month), "mine.txt")))
-        IO.Directory.Delete(IO.Path.Combine(Folder, CStr(Now.Month)), True)
+        Assert.True(IO.File.Exists(IO.Path.Combine(probe, "mine.txt")))
+        IO.Directory.Delete(probe, True)
         IO.File.Delete(IO.Path.Combine(Folder, "Settings.ini"))
 
-        IO.File.WriteAllText(IO.Path.Combine(Folder, CStr(Now.Month)), "")
+        IO.File.WriteAllText(probe, "")
         ' A folder in the settings file's place: a file that can't be written, even by root.
         IO.Directory.CreateDirectory(IO.Path.Combine(Folder, "Settings.ini"))
         Dim form = Start(unlocked:=False)
