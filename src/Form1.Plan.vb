@@ -1,10 +1,4 @@
-Imports System.Math
-Imports System.Drawing.Drawing2D
 Imports System.Diagnostics
-Imports System.IO.File
-Imports WMPLib 'WMPLib reference
-Imports Microsoft.WindowsAPICodePack.ApplicationServices
-
 
 Partial Public Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm

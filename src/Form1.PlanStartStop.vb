@@ -1,6 +1,3 @@
-Imports System.IO.Compression
-Imports WMPLib
-Imports System.ComponentModel
 Imports System.Drawing
 
 Partial Public Class Form1

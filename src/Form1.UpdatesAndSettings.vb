@@ -1,10 +1,5 @@
-Imports System.Security.Cryptography
-
-
-Imports Microsoft.WindowsAPICodePack.Dialogs
 Imports Microsoft.WindowsAPICodePack.Taskbar
 Imports Microsoft.WindowsAPICodePack.Shell
-Imports Microsoft.WindowsAPICodePack.Dialogs.Controls
 
 Partial Public Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm

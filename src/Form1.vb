@@ -1,6 +1,3 @@
-Imports System.Globalization.DateTimeFormatInfo
-Imports System.IO.Compression
-Imports WMPLib
 Imports Microsoft.WindowsAPICodePack.Taskbar
 
 Partial Public Class Form1
