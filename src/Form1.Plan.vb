@@ -26,7 +26,7 @@ Partial Public Class Form1
     ''' </summary>
     Dim oznaceniprogramu As String = "5550"
     Dim pcverze As String = "5.0"
-    Dim actPokusůZkývá As Integer = 20
+    Dim actPokusůZbývá As Integer = 20
     Dim CommandInputArg As String
     Dim MYjumplist As Microsoft.WindowsAPICodePack.Taskbar.JumpList
 
@@ -138,12 +138,12 @@ Partial Public Class Form1
     'DragDrop
     Private Sub tbUpřesnění1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles tbUpřesnění1.DragDrop
 
-        Dim Sath As Array
+        Dim Cesty As Array
         ' "FileNameW" gives an array of dropped paths, and only the first one is used. Dropped
         ' text carries none, and leaves the field as it is.
-        Sath = e.Data.GetData("FileNameW", False)
+        Cesty = e.Data.GetData("FileNameW", False)
 
-        If Sath IsNot Nothing Then tbUpřesnění1.Text = Sath.GetValue(0)
+        If Cesty IsNot Nothing Then tbUpřesnění1.Text = Cesty.GetValue(0)
 
     End Sub
 
@@ -201,8 +201,8 @@ Partial Public Class Form1
             End Try
 
 
-            Dim pHodina As String
-            Dim pMinuta As String
+            Dim pDen As String
+            Dim pMěsíc As String
 
 #Region "Kontrola stavu"
             'POKUD tbČasČas = time
@@ -213,19 +213,19 @@ Partial Public Class Form1
 
             ElseIf rbDateAndTime.Checked = True Then 'POKUD tbDatumDatum + tbDatumČas = date + time
 
-                'Print current time to string
-                pHodina = Now.Day
-                pMinuta = Now.Month
+                'Print current date to string
+                pDen = Now.Day
+                pMěsíc = Now.Month
 
-                If pHodina.Length = 1 Then
-                    pHodina = "0" & pHodina
+                If pDen.Length = 1 Then
+                    pDen = "0" & pDen
                 End If
-                If pMinuta.Length = 1 Then
-                    pMinuta = "0" & pMinuta
+                If pMěsíc.Length = 1 Then
+                    pMěsíc = "0" & pMěsíc
                 End If
 
                 'If controls = current time
-                If tbDatumDatum.Text & " " & tbDatumČas.Text = pHodina & "." & pMinuta & "." & Now.Year & " " & TimeString Then
+                If tbDatumDatum.Text & " " & tbDatumČas.Text = pDen & "." & pMěsíc & "." & Now.Year & " " & TimeString Then
 
                     provéstAkci = True
                     povolit = False
@@ -521,14 +521,14 @@ Partial Public Class Form1
         lbJumpList.Items.Clear()
 
         'ComboBox přidávání hodnot
-        Dim rbNS As Integer
+        Dim i As Integer
         ' Section names are read by index until one throws, so at most 1000 plans are listed. Both
         ' lists are cleared first so no plan appears twice.
-        For rbNS = 0 To 999
+        For i = 0 To 999
             Try
-                lbUloženéÚlohy.Items.Add(iniT.GetSectionNames(rbNS))
+                lbUloženéÚlohy.Items.Add(iniT.GetSectionNames(i))
                 'Jumplist
-                lbJumpList.Items.Add(iniT.GetSectionNames(rbNS))
+                lbJumpList.Items.Add(iniT.GetSectionNames(i))
             Catch ex As Exception
                 Exit For
             End Try

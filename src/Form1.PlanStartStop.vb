@@ -51,21 +51,21 @@ Partial Public Class Form1
             End If
             Try
                 ' převedeni na sekundy
-                Dim overround As Integer = Int(tbCdSec.Text) + Int(tbCdMin.Text) * 60 + Int(tbCdHour.Text) * 3600
+                Dim celkemSekund As Integer = Int(tbCdSec.Text) + Int(tbCdMin.Text) * 60 + Int(tbCdHour.Text) * 3600
                 tbCdHour.Text = 0
                 tbCdMin.Text = 0
                 tbCdSec.Text = 0
 
 
                 ' Normalises the total back into hours, minutes and seconds. For example, 0 h 90
-                ' min 75 s gives overround 5475, which shows as 1 h, 31 min, 15 s.
-                tbCdHour.Text = Int(CStr(overround / 3600))
-                tbCdMin.Text = Int(CStr((overround - Int(tbCdHour.Text) * 3600) / 60))
-                tbCdSec.Text = overround - (tbCdHour.Text * 3600) - (tbCdMin.Text * 60)
+                ' min 75 s gives celkemSekund 5475, which shows as 1 h, 31 min, 15 s.
+                tbCdHour.Text = Int(CStr(celkemSekund / 3600))
+                tbCdMin.Text = Int(CStr((celkemSekund - Int(tbCdHour.Text) * 3600) / 60))
+                tbCdSec.Text = celkemSekund - (tbCdHour.Text * 3600) - (tbCdMin.Text * 60)
 
                 ' Totals under 5 seconds are refused, including negative input. The timer is also
                 ' stopped.
-                If overround < 5 Then
+                If celkemSekund < 5 Then
                     timProcess.Enabled = False
                     MsgBox("Plán musí mít alespoň 5 sekund")
                     povolit = False

@@ -85,24 +85,24 @@ Partial Public Class Form1
     End Sub
 
     Private Sub timKontrolaAktualizace_Tick(sender As System.Object, e As System.EventArgs) Handles timKontrolaAktualizace.Tick
-        Dim strDate As String
+        Dim strVerze As String
 
-        ' actPokusůZkývá counts the remaining polls. When it reaches zero the timer stops, but
+        ' actPokusůZbývá counts the remaining polls. When it reaches zero the timer stops, but
         ' this tick still reads the file once more.
-        If actPokusůZkývá = 0 Then
+        If actPokusůZbývá = 0 Then
             timKontrolaAktualizace.Enabled = False
         Else
-            actPokusůZkývá -= 1
+            actPokusůZbývá -= 1
         End If
         Try
             ' Until the background download has produced dwn.txt, opening it throws. That tick
             ' then shows the failure text, and a later tick tries again.
             FileOpen(1, My.Application.Info.DirectoryPath & "\dwn.txt", OpenMode.Input)
-            strDate = LineInput(1)
+            strVerze = LineInput(1)
             FileClose(1)
             ' This compares strings character by character, not numbers. The downloaded text and
             ' pcverze must share one format for "newer" to mean what it should.
-            If strDate > pcverze Then
+            If strVerze > pcverze Then
                 btnStáhnouNovouVerzi.Visible = True
                 panAktual.StateCommon.Back.Color1 = Color.FromArgb(255, 128, 255)
                 Refresh()
@@ -115,10 +115,10 @@ Partial Public Class Form1
             btnStáhnouNovouVerzi.Visible = False
             panAktual.StateCommon.Back.Color1 = Color.FromArgb(255, 192, 255)
             Refresh()
-            strDate = "Nepodařilo se zjistit, zkuste to prosím později"
+            strVerze = "Nepodařilo se zjistit, zkuste to prosím později"
         End Try
 
-        lblWebVerze.Text = strDate
+        lblWebVerze.Text = strVerze
 
     End Sub
 
@@ -265,7 +265,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Public Sub zápsiJumplistu()
+    Public Sub zápisJumplistu()
 
         Try
             ' Building the jump list throws where the taskbar has no jump-list support. The Catch
@@ -283,7 +283,7 @@ Partial Public Class Form1
         ' Disabled before the write, so the jump list is written once per time the timer is
         ' enabled.
         timZápisJumplistu.Enabled = False
-        zápsiJumplistu()
+        zápisJumplistu()
     End Sub
 
     Private Sub KryptonNumericUpDown1_ValueChanged(sender As System.Object, e As System.EventArgs) Handles KryptonNumericUpDown1.ValueChanged
@@ -302,7 +302,7 @@ Partial Public Class Form1
         ini.Write("General", "OnTask", chbInTask.Checked)
         ini.Write("General", "HideToSysTray", chbHideToSysTray.Checked)
         ' Rebuilds the jump list on every save, so it matches the stored settings.
-        zápsiJumplistu()
+        zápisJumplistu()
 
         KryptonLabel24.Text = "Stav nastavení: Změny uloženy"
         panSetZměny.StateCommon.Back.Color1 = Color.FromArgb(191, 210, 234)
