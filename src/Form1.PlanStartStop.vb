@@ -23,14 +23,8 @@ Partial Public Class Form1
             Try
                 pokus = tbDatumČas.Text
                 pokus = tbDatumDatum.Text
-                ' A date and time already past rejects the plan, whatever the value of UložitPlán.
+                ' A date and time already past rejects the plan.
                 If (CDate(tbDatumDatum.Text & " " & tbDatumČas.Text) < Now) Then
-                    If (UložitPlán <> "True") Then
-                        povolit = False
-                    Else
-                        povolit = False
-                    End If
-
                     povolit = False
                 End If
 
@@ -59,8 +53,8 @@ Partial Public Class Form1
 
                 ' Normalises the total back into hours, minutes and seconds. For example, 0 h 90
                 ' min 75 s gives celkemSekund 5475, which shows as 1 h, 31 min, 15 s.
-                tbCdHour.Text = Int(CStr(celkemSekund / 3600))
-                tbCdMin.Text = Int(CStr((celkemSekund - Int(tbCdHour.Text) * 3600) / 60))
+                tbCdHour.Text = Int(celkemSekund / 3600)
+                tbCdMin.Text = Int((celkemSekund - Int(tbCdHour.Text) * 3600) / 60)
                 tbCdSec.Text = celkemSekund - (tbCdHour.Text * 3600) - (tbCdMin.Text * 60)
 
                 ' Totals under 5 seconds are refused, including negative input. The timer is also
@@ -204,10 +198,6 @@ Partial Public Class Form1
             tbCdHour.ReadOnly = True
             tbČasČas.ReadOnly = True
 
-            rbTime.Enabled = False
-            rbDateAndTime.Enabled = False
-            rbCountdown.Enabled = False
-
             If (rbTime.Checked) Then
                 rbTime.Enabled = True
                 tbČasČas.Enabled = True
@@ -224,9 +214,6 @@ Partial Public Class Form1
 
             tbUpřesnění1.ReadOnly = True
             tbUpřesnění2.ReadOnly = True
-
-            btnOpen.Enabled = False
-            btnSave.Enabled = False
 
             KryptonGroup13.StateCommon.Back.Color1 = Color.FromArgb(244, 244, 244)
             Me.Refresh()
@@ -276,11 +263,6 @@ Partial Public Class Form1
         btnAkceHibernace.Enabled = True
         tbDatumDatum.ReadOnly = False
         tbDatumČas.ReadOnly = False
-        tbCdSec.ReadOnly = False
-        tbCdMin.ReadOnly = False
-        tbCdHour.ReadOnly = False
-        tbČasČas.ReadOnly = False
-
         tbCdSec.ReadOnly = False
         tbCdMin.ReadOnly = False
         tbCdHour.ReadOnly = False

@@ -295,7 +295,7 @@ Partial Public Class Form1
 
     Private Sub btnSetSave_Click(sender As System.Object, e As System.EventArgs) Handles btnSetSave.Click
 
-        ini.Write("General", "Opac", CStr(numOpacity.Value))
+        ini.Write("General", "Opac", numOpacity.Value)
         ' Booleans are saved as their text form. The readers compare that text against True
         ' through implicit conversion.
         ini.Write("General", "OnTop", chbOnTop.Checked)

@@ -26,9 +26,7 @@ Partial Public Class Form1
                 My.Computer.FileSystem.DeleteDirectory(My.Application.Info.DirectoryPath & "\" & Now.Month, FileIO.DeleteDirectoryOption.DeleteAllContents)
             End If
         Catch ex1 As Exception
-            Dim MsgBoxGoWeb As Boolean
-            MsgBoxGoWeb = MsgBox("Chyba 53/001- Přístup odepřen" & vbCrLf & "Chcete otevřít webovou stránku s řešením chyby?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes
-            If MsgBoxGoWeb = True Then
+            If MsgBox("Chyba 53/001- Přístup odepřen" & vbCrLf & "Chcete otevřít webovou stránku s řešením chyby?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Try
                     Process.Start("http://help.example/Errors.html")
                 Catch ex2 As Exception
@@ -174,8 +172,7 @@ Partial Public Class Form1
         ' A disabled start button means a plan is running. Answering No cancels the close and
         ' keeps the plan going.
         If btnStartPlánu.Enabled = False Then
-            Dim MessBox As Boolean = MsgBox("Uzavřením tohoto okna dojde k zastavení plánu." & vbCrLf & "Přejete si tedy zastavit plán a zavřít toto okno?", MsgBoxStyle.YesNo) = MsgBoxResult.No
-            If MessBox = True Then e.Cancel = True
+            If MsgBox("Uzavřením tohoto okna dojde k zastavení plánu." & vbCrLf & "Přejete si tedy zastavit plán a zavřít toto okno?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then e.Cancel = True
         End If
     End Sub
 
