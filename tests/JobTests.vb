@@ -1,11 +1,11 @@
-''' <summary>One test a job of ../shared/jobs.md, through Form1 as the program shows it.</summary>
+''' <summary>One test for each job the program does, through Form1 as the program shows it.</summary>
 Public Class JobTests
     Inherits Ui
 
     Private Const Refusal As String = "Tuto funkci nelze použít, protože máte neaktivovaný program."
 
     <Fact>
-    Public Sub Job01_StartShowsFiveTabsUnactivatedAndLocked()
+    Public Sub StartShowsFiveTabsUnactivatedAndLocked()
         Dim form = Start(unlocked:=False)
         Assert.Equal(5, form.XtraTabControl2.TabCount)
         Assert.StartsWith("Program ještě nebyl aktivován", form.lblStavAktivace.Text)
@@ -16,7 +16,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job02_EachStartIsCountedAndShown()
+    Public Sub EachStartIsCountedAndShown()
         Start(unlocked:=False).Dispose()
         Dim firstStart As String = Ini("Settings.ini").ReadString("Stat", "StLast", "")
         Ini("Settings.ini").Write("Stat", "Zpr", 3)
@@ -28,7 +28,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job03_UnwritableFolderDisablesTabsAndRunsOn()
+    Public Sub UnwritableFolderDisablesTabsAndRunsOn()
         ' A folder of the probe's name that is already there is not the probe's to delete.
         Dim probe As String = IO.Path.Combine(Folder, CStr(Now.Month))
         IO.Directory.CreateDirectory(probe)
@@ -49,7 +49,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job04_UpdateCheckShowsNewerVersionOrFailure()
+    Public Sub UpdateCheckShowsNewerVersionOrFailure()
         Dim form = StartUpdateCheck()
         Assert.True(WaitFor(Function() form.lblWebVerze.Text = "Nepodařilo se zjistit, zkuste to prosím později", 5))
         IO.File.WriteAllText(IO.Path.Combine(Folder, "dwn.txt"), "5.1" & vbCrLf)
@@ -59,7 +59,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job05_TimePlanRunsItsActionOnce()
+    Public Sub TimePlanRunsItsActionOnce()
         Dim form = Start()
         Plan(form, form.btnAkceZpráva, form.rbTime, Now.AddSeconds(3).ToString("HH:mm:ss"), "Čas na přestávku")
         ' Dropped text is no file: the details keep their text.
@@ -78,7 +78,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job05a_ShutdownGoesToTheShutdownCommand()
+    Public Sub ShutdownGoesToTheShutdownCommand()
         Dim form = Start()
         Plan(form, form.btnAkceVypnout, form.rbTime, Now.AddSeconds(2).ToString("HH:mm:ss"))
         Click(form.btnStartPlánu)
@@ -87,7 +87,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job06_GatedActionsAndCountdownAreRefused()
+    Public Sub GatedActionsAndCountdownAreRefused()
         Dim form = Start()
         Click(form.btnAkceProgram)
         Assert.Equal({Refusal & vbCrLf & "Chctete se dozvědět, jak zdarma program aktivovat?"}, Messages)
@@ -100,7 +100,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job07_SavePresetWritesItsSection()
+    Public Sub SavePresetWritesItsSection()
         Dim form = Start()
         Plan(form, form.btnAkceWeb, form.rbTime, "23:59:59", "http://example.cz/")
         Type(form.tbUložit, "Večerní zprávy")
@@ -116,7 +116,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job08_ChoosingAPresetFillsTheForm()
+    Public Sub ChoosingAPresetFillsTheForm()
         SavePreset("Ráno", "Action", "btnAkceZpráva", "rbTime", True, "tbČasČas", "06:30:00", "tbUpřesnění1", "Vstávat")
         Dim form = Start()
         form.lbUloženéÚlohy.SelectedItem = "Ráno"
@@ -129,7 +129,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job09_CommandLineLoadsThePresetAndStartsItOnlyAfterTheLock()
+    Public Sub CommandLineLoadsThePresetAndStartsItOnlyAfterTheLock()
         ' The program takes its last argument as the preset's name: in the tests, the runner's.
         Dim time As String = Now.AddSeconds(25).ToString("HH:mm:ss")
         SavePreset(Environment.GetCommandLineArgs().Last(), "Action", "btnAkceVypnout", "rbTime", True, "tbČasČas", time)
@@ -144,7 +144,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job10_WrongKeyIsRefused()
+    Public Sub WrongKeyIsRefused()
         Dim form = Start()
         form.XtraTabControl2.SelectedTabPage = form.TabActivation
         Type(form.tbActOverMail, "novak@example.cz")
@@ -155,7 +155,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job11_ListedKeyShowsItsProgramAndVersion()
+    Public Sub ListedKeyShowsItsProgramAndVersion()
         Using KeyFile.Holding(EasyStartKey)
             Dim form = Start()
             form.XtraTabControl2.SelectedTabPage = form.TabActivation
@@ -171,7 +171,7 @@ Public Class JobTests
     Friend Const EasyStartKey As String = "1012-3456-7819-1230"
 
     <Fact>
-    Public Sub Job12_SettingsAreAppliedSavedAndRestored()
+    Public Sub SettingsAreAppliedSavedAndRestored()
         Dim form = Start()
         form.XtraTabControl2.SelectedTabPage = form.TabSettings
         Click(form.chbOnTop)
@@ -202,7 +202,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job13_JumpListGetsTheSlotsAndTheActivationLink()
+    Public Sub JumpListGetsTheSlotsAndTheActivationLink()
         SavePreset("Ráno", "Action", "btnAkceVypnout")
         Dim form = Start()
         Dim taskbarButtons = Microsoft.WindowsAPICodePack.Taskbar.TaskbarManager.Instance.ThumbnailToolbars.Buttons
@@ -227,7 +227,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job14_ClosingSavesTheWindowAndKeepsARunningPlanOnNo()
+    Public Sub ClosingSavesTheWindowAndKeepsARunningPlanOnNo()
         Dim form = Start()
         form.Location = New Point(30, 40)
         form.Close()
@@ -243,7 +243,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job16_ActivateButtonOpensTheActivationTab()
+    Public Sub ActivateButtonOpensTheActivationTab()
         Dim form = Start()
         form.XtraTabControl2.SelectedTabPage = form.TabHome
         Click(form.btnAktivovat)
